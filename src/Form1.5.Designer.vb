@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents chbOnTask As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents KryptonLabel16 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLinkLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonLabel15 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel18 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel19 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents KryptonButton2 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents lblOnlineAktivace As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonGroup6 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonBorderEdge2 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents btnNextSekce3 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnNextSekce2 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnSTop As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnNextSekce1 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnS10 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnS1 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnS9 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnS2 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnS8 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnS3 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnS7 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnS4 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnS6 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnS5 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonBorderEdge3 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents chsSekce As ComponentFactory.Krypton.Toolkit.KryptonCheckSet
+    Friend WithEvents chcNadsekcce As ComponentFactory.Krypton.Toolkit.KryptonCheckSet
+    Friend WithEvents KryptonGroup7 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonBorderEdge21 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents btnP1 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonBorderEdge20 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents btnP5 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonBorderEdge19 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents btnP8 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonBorderEdge18 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents btnP7 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonBorderEdge17 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents btnP4 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonBorderEdge16 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents btnP6 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonBorderEdge15 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents btnP9 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonBorderEdge14 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents btnP3 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonBorderEdge13 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents btnP10 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnP2 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnP0 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonBorderEdge12 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonBorderEdge11 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonBorderEdge10 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonBorderEdge9 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+End Class

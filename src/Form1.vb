@@ -1,0 +1,45 @@
+Imports Gold_EasyStart.workIni
+
+Partial Public Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Public pcverze As String = "951"
+    ''' <summary>
+    ''' Built from the program folder, not the working directory, so the INI files stay beside the
+    ''' executable.
+    ''' </summary>
+    Public ini As IniReader = New IniReader(My.Application.Info.DirectoryPath & "\set.ini")
+    Public iniStat As IniReader = New IniReader(My.Application.Info.DirectoryPath & "\stat9.ini"), iniStatTemp As IniReader = New IniReader(My.Application.Info.DirectoryPath & "\statTemp.ini")
+    Public oznaceniprogramu As String = "1995"
+    Public aktivováno As SByte = -1, Aktualizovat As SByte = -1
+    Public actPointPage As String = "http://miniaplikace.blueboard.cz/dcounter.php?hid=YOUR_COUNTER_ID&down=true&url=http://downloads.example/aktivace/GES_95"
+    Public timOProgramu_ID_mess As Integer = 0
+
+    Private setGraphicsEffects As Boolean = True, vyvoláníNeaktivace As Boolean = False
+    ''' <summary>
+    ''' Ends with a backslash, so file names are appended directly.
+    ''' </summary>
+    Private apppath As String = My.Application.Info.DirectoryPath & "\"
+    Private ini7 As IniReader = New IniReader(apppath & "data7.ini")
+    Private zvolenásekce As Integer = 1, zvolenáSekceOd As Integer = 1, zvolenápoložka As String = ""
+    Private message As String = "nezobrazeno"
+    Private načítáníPoložky As Boolean = True
+    Private delsection As Integer = 0
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            ' Components are released only on explicit disposal, not during finalization.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' In Finally so the base form is disposed even if releasing components throws.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+End Class
