@@ -116,7 +116,7 @@ Partial Public Class Form1
 
         If KryptonMessageBox.Show("Chcete obrázek z náhledu uložit?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Try
-                newImage.Save(apppath & "logoSec\gesLogo" & picName & ".png", Imaging.ImageFormat.Png)
+                newImage.Save(apppath & "logoSec/gesLogo" & picName & ".png", Imaging.ImageFormat.Png)
                 KryptonMessageBox.Show("Ikona přidána pod číslem " & picName, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 KryptonListBox2.Items.Add(picName)
                 KryptonListBox2.Sorted = True

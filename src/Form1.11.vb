@@ -4,12 +4,6 @@ Imports ComponentFactory.Krypton.Toolkit
 Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    ' Deklarace IniReaderů
-    ''' <summary>
-    ''' Holds the per-period totals: one section per item name, one key per day, value is the
-    ''' summed play count.
-    ''' </summary>
-    Public iniStatTemp As IniReader
 
     Private Sub KryptonButton26_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton26.Click
 
@@ -251,7 +245,7 @@ Partial Public Class Form1
         Try
             ' Image.FromFile keeps the file open while the image is in use; a missing or
             ' unreadable file leaves the preview empty.
-            PictureBox2.StateCommon.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\Layout\" & cbLayouts.Text)
+            PictureBox2.StateCommon.Image = Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "/Layout/" & cbLayouts.Text)
         Catch ex As Exception
             PictureBox2.StateCommon.Image = Nothing
         End Try

@@ -17,12 +17,24 @@ Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
     Public netverze As String 'Globální prom prokontrolu aktualizací
-    Public Aktualizovat As SByte 'Aktualizaz programu na internetovém médiu
     Public MYjumplist As JumpList
 
 #Region "Deklarace prom"
     Dim gspExist As String 'Starovávací program
 #End Region
+
+    ''' <summary>
+    ''' The target of a Windows shortcut (.lnk), with gspExist set to ""; any other path comes back
+    ''' as it is, with gspExist set to "nolnk". An unreadable shortcut gives "".
+    ''' </summary>
+    Function getShorcutPath(ByVal path As String) As String
+        If Not path.EndsWith(".lnk", StringComparison.OrdinalIgnoreCase) Then
+            gspExist = "nolnk"
+            Return path
+        End If
+        gspExist = ""
+        Return ShortcutTarget(path)
+    End Function
 
 #Region "JumpList"
     Sub NáhledJumplistu()
@@ -338,7 +350,7 @@ Partial Public Class Form1
 
         Dim hImage As Image
         Try
-            StateCommon.Header.Back.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\Layout\" & ini.ReadString("Settings", "Layout", ""))
+            StateCommon.Header.Back.Image = Image.FromFile(My.Application.Info.DirectoryPath & "/Layout/" & ini.ReadString("Settings", "Layout", ""))
 
         Catch ex As Exception
             StateCommon.Header.Back.Image = Nothing

@@ -11,7 +11,6 @@ Imports Microsoft.WindowsAPICodePack.Taskbar
 Partial Public Class Form1
 	Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-	Private vyvoláníNeaktivace As Boolean
   ''' <summary>
   ''' Builds the "Pinned items" category from up to ten slots, JumpList/Item1Name to Item10Name, and
   ''' commits it to MYjumplist. Each slot's name is also the section in ini7 whose Path key gives

@@ -14,11 +14,6 @@ Imports DevExpress.Utils.Drawing
 Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    ''' <summary>
-    ''' First section of the current group of ten: 1, 11 or 21, set by the group buttons.
-    ''' </summary>
-    Dim zvolenáSekceOd As Integer
-    Private zvolenápoložka As String
 
     Private Sub btnS9_Click(sender As Object, e As EventArgs) Handles btnS9.Click
         ' Copies that are not activated are sent back to section 1. The activation status is shown
@@ -70,6 +65,104 @@ Partial Public Class Form1
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    Private Sub btnS1_Click(sender As Object, e As EventArgs) Handles btnS1.Click
+        LoadSection(0, btnS1)
+    End Sub
+
+    Private Sub btnS2_Click(sender As Object, e As EventArgs) Handles btnS2.Click
+        LoadSection(1, btnS2)
+    End Sub
+
+    Private Sub btnS3_Click(sender As Object, e As EventArgs) Handles btnS3.Click
+        LoadSection(2, btnS3)
+    End Sub
+
+    Private Sub btnS4_Click(sender As Object, e As EventArgs) Handles btnS4.Click
+        LoadSection(3, btnS4)
+    End Sub
+
+    Private Sub btnS5_Click(sender As Object, e As EventArgs) Handles btnS5.Click
+        LoadSection(4, btnS5)
+    End Sub
+
+    Private Sub btnS6_Click(sender As Object, e As EventArgs) Handles btnS6.Click
+        LoadSection(5, btnS6)
+    End Sub
+
+    Private Sub btnS7_Click(sender As Object, e As EventArgs) Handles btnS7.Click
+        LoadSection(6, btnS7)
+    End Sub
+
+    Private Sub btnS8_Click(sender As Object, e As EventArgs) Handles btnS8.Click
+        LoadSection(7, btnS8)
+    End Sub
+
+    ''' <summary>
+    ''' Shows section zvolenáSekceOd + offset as btnS9_Click does, without its activation gate:
+    ''' inactive copies are sent to btnS1.
+    ''' </summary>
+    Private Sub LoadSection(ByVal offset As Integer, ByVal button As KryptonCheckButton)
+        zvolenásekce = zvolenáSekceOd + offset
+        LoadItems()
+        LoadAllIkons()
+
+        Try
+            imgSlide.Images.Clear()
+            imgSlide.Images.Add(ResizeLogo(button.Values.Image, New Size(424, 260), Color.White))
+            Me.Refresh()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The Top list: the item view reset as for a section, then the ten names that createTop10
+    ''' wrote to TopScore ts0 to ts9.
+    ''' </summary>
+    Sub loadtop()
+        LoadItems()
+        Dim buttons As KryptonCheckButton() = {btnP1, btnP2, btnP3, btnP4, btnP5, btnP6, btnP7, btnP8, btnP9, btnP10}
+        For i As Integer = 0 To 9
+            buttons(i).Text = ini7.ReadString("TopScore", "ts" & i, "")
+        Next
+        LoadAllIkons()
+    End Sub
+
+    ''' <summary>
+    ''' All ten item buttons share this handler. An empty button chooses nothing.
+    ''' </summary>
+    Private Sub btnP10_Click(sender As Object, e As EventArgs) Handles btnP10.Click, btnP9.Click, btnP8.Click, btnP7.Click, btnP6.Click, btnP5.Click, btnP4.Click, btnP3.Click, btnP2.Click, btnP1.Click
+        If sender.Text = "" Then Exit Sub
+        zvolenápoložka = sender.Text
+        LoadDetails()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the chosen item: name, label, description, score, play time, a missing target, its icon
+    ''' in the slider (timSlideNext then adds Image1 and Image2), and enables the start buttons.
+    ''' Nothing happens when no item is chosen.
+    ''' </summary>
+    Sub LoadDetails()
+        If zvolenápoložka = "" Then Exit Sub
+        Dim cíl As String = getShorcutPath(ini7.ReadString(zvolenápoložka, "Path", ""))
+        Dim čas As Integer = ini7.ReadInteger(zvolenápoložka, "TimePlay", 0)
+        lblNázev.Text = zvolenápoložka
+        lblNázev.Values.Description = ini7.ReadString(zvolenápoložka, "Label", "")
+        txDescription.Text = ini7.ReadString(zvolenápoložka, "Description", "")
+        pbScore.Text = ini7.ReadInteger(zvolenápoložka, "Score", 0)
+        lblTimePlay.Text = čas \ 60 & ":" & Format(čas Mod 60, "00")
+        lblCílNeexistuje.Visible = Not My.Computer.FileSystem.FileExists(cíl)
+        message = "nezobrazeno"
+        imgSlide.Images.Clear()
+        Try
+            imgSlide.Images.Add(ResizeLogo(iconimage(cíl, 48, 48), New Size(424, 260), Color.White))
+        Catch ex As Exception
+        End Try
+        timSlideNext.Enabled = True
+        btnStart.Enabled = True
+        btnMinStart.Enabled = True
     End Sub
 
     ''' <summary>

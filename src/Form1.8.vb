@@ -329,16 +329,16 @@ Partial Public Class Form1
                 ' that saves goes into tbObrázek1, and its TextChanged reloads the preview from
                 ' the file.
                 Try 'uložení obrázku
-                    pbTest1.Image.Save(apppath & "thumbnails\" & tbNázev.Text & "1.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-                    tbObrázek1.Text = apppath & "thumbnails\" & tbNázev.Text & "1.jpg"
+                    pbTest1.Image.Save(apppath & "thumbnails/" & tbNázev.Text & "1.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                    tbObrázek1.Text = apppath & "thumbnails/" & tbNázev.Text & "1.jpg"
                 Catch ex As Exception
                     Try
-                        pbTest1.Image.Save(apppath & "thumbnails\" & tbNázev.Text & "11.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-                        tbObrázek1.Text = apppath & "thumbnails\" & tbNázev.Text & "11.jpg"
+                        pbTest1.Image.Save(apppath & "thumbnails/" & tbNázev.Text & "11.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                        tbObrázek1.Text = apppath & "thumbnails/" & tbNázev.Text & "11.jpg"
                     Catch ex2 As Exception
                         Try 'ošetření chyby při nemožnosti uložit
-                            pbTest1.Image.Save(apppath & "thumbnails\" & tbNázev.Text & "21.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-                            tbObrázek1.Text = apppath & "thumbnails\" & tbNázev.Text & "21.jpg"
+                            pbTest1.Image.Save(apppath & "thumbnails/" & tbNázev.Text & "21.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                            tbObrázek1.Text = apppath & "thumbnails/" & tbNázev.Text & "21.jpg"
                         Catch ex3 As Exception
                             chyba = True
                         End Try
@@ -388,16 +388,16 @@ Partial Public Class Form1
 
                 ' Same three-name fallback as the first thumbnail, written into tbObrázek2.
                 Try 'uložení obrázku
-                    pbTest2.Image.Save(apppath & "thumbnails\" & tbNázev.Text & "1.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-                    tbObrázek2.Text = apppath & "thumbnails\" & tbNázev.Text & "1.jpg"
+                    pbTest2.Image.Save(apppath & "thumbnails/" & tbNázev.Text & "1.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                    tbObrázek2.Text = apppath & "thumbnails/" & tbNázev.Text & "1.jpg"
                 Catch ex As Exception
                     Try
-                        pbTest2.Image.Save(apppath & "thumbnails\" & tbNázev.Text & "11.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-                        tbObrázek2.Text = apppath & "thumbnails\" & tbNázev.Text & "11.jpg"
+                        pbTest2.Image.Save(apppath & "thumbnails/" & tbNázev.Text & "11.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                        tbObrázek2.Text = apppath & "thumbnails/" & tbNázev.Text & "11.jpg"
                     Catch ex2 As Exception
                         Try 'ošetření chyby při nemožnosti uložit
-                            pbTest2.Image.Save(apppath & "thumbnails\" & tbNázev.Text & "21.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-                            tbObrázek2.Text = apppath & "thumbnails\" & tbNázev.Text & "21.jpg"
+                            pbTest2.Image.Save(apppath & "thumbnails/" & tbNázev.Text & "21.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                            tbObrázek2.Text = apppath & "thumbnails/" & tbNázev.Text & "21.jpg"
                         Catch ex3 As Exception
                             chyba = True
                         End Try

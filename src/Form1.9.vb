@@ -318,7 +318,7 @@ Partial Public Class Form1
     Private Sub KryptonListBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles KryptonListBox3.SelectedIndexChanged
         Try
             ' With no image assigned, or a missing file, the preview is cleared.
-            KryptonCheckButton2.Values.Image = Image.FromFile(apppath & "logoSec\gesLogo" & ini7.ReadString("SectionImages", "si" & KryptonListBox3.SelectedItem, "") & ".png")
+            KryptonCheckButton2.Values.Image = Image.FromFile(apppath & "logoSec/gesLogo" & ini7.ReadString("SectionImages", "si" & KryptonListBox3.SelectedItem, "") & ".png")
         Catch ex As Exception
             KryptonCheckButton2.Values.Image = Nothing
         End Try

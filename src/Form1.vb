@@ -9,6 +9,11 @@ Partial Public Class Form1
     ''' executable.
     ''' </summary>
     Public ini As IniReader = New IniReader(My.Application.Info.DirectoryPath & "\set.ini")
+    ' Deklarace IniReaderů
+    ''' <summary>
+    ''' Holds the per-period totals: one section per item name, one key per day, value is the
+    ''' summed play count.
+    ''' </summary>
     Public iniStat As IniReader = New IniReader(My.Application.Info.DirectoryPath & "\stat9.ini"), iniStatTemp As IniReader = New IniReader(My.Application.Info.DirectoryPath & "\statTemp.ini")
     Public oznaceniprogramu As String = "1995"
     Public aktivováno As SByte = -1, Aktualizovat As SByte = -1
@@ -17,10 +22,13 @@ Partial Public Class Form1
 
     Private setGraphicsEffects As Boolean = True, vyvoláníNeaktivace As Boolean = False
     ''' <summary>
-    ''' Ends with a backslash, so file names are appended directly.
+    ''' Ends with the directory separator, so file names are appended directly.
     ''' </summary>
-    Private apppath As String = My.Application.Info.DirectoryPath & "\"
+    Private apppath As String = My.Application.Info.DirectoryPath & IO.Path.DirectorySeparatorChar
     Private ini7 As IniReader = New IniReader(apppath & "data7.ini")
+    ''' <summary>
+    ''' First section of the current group of ten: 1, 11 or 21, set by the group buttons.
+    ''' </summary>
     Private zvolenásekce As Integer = 1, zvolenáSekceOd As Integer = 1, zvolenápoložka As String = ""
     Private message As String = "nezobrazeno"
     Private načítáníPoložky As Boolean = True
@@ -41,5 +49,9 @@ Partial Public Class Form1
             ' In Finally so the base form is disposed even if releasing components throws.
             MyBase.Dispose(disposing)
         End Try
+    End Sub
+
+    Public Sub New()
+        InitializeComponent()
     End Sub
 End Class

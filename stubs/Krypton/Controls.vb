@@ -196,6 +196,16 @@ Public Class KryptonGroup
 
     Protected Overrides Sub OnLayout(e As LayoutEventArgs)
         MyBase.OnLayout(e)
+        PlacePanel()
+    End Sub
+
+    ' Layout is suspended while the designer builds the form; anchored children need the size now.
+    Protected Overrides Sub OnSizeChanged(e As EventArgs)
+        MyBase.OnSizeChanged(e)
+        PlacePanel()
+    End Sub
+
+    Private Sub PlacePanel()
         Dim l = Has(PaletteDrawBorders.Left), t = Has(PaletteDrawBorders.Top)
         Panel.SetBounds(l, t, Width - l - Has(PaletteDrawBorders.Right), Height - t - Has(PaletteDrawBorders.Bottom))
     End Sub
@@ -293,6 +303,11 @@ End Class
 
 Public Class KryptonTrackBar
     Inherits TrackBar
+
+    Public Sub New()
+        AutoSize = False
+    End Sub
+
     Public Property BackStyle As PaletteBackStyle
     Public Property DrawBackground As Boolean
     Public Property TrackBarSize As PaletteTrackBarSize
