@@ -10,7 +10,7 @@ Partial Public Class Form1
         Try
             ' Remove the totals of the previous run so they are not added into this one; a
             ' missing file only throws, and that is ignored.
-            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\statTemp.ini", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\statTemp.ini")
         Catch ex As Exception
         End Try
         Dim StatDate As Date

@@ -48,9 +48,10 @@ Namespace workIni
                         i -= 1
                     End While
                 End If
-                lines.Insert(i, "")
+                lines.Insert(i, key & "=")
             End If
-            lines(i) = key & "=" & CStr(value)
+            ' An existing key keeps its name as written.
+            lines(i) = lines(i).Substring(0, lines(i).IndexOf("="c) + 1) & CStr(value)
             Uložit(lines)
         End Sub
 

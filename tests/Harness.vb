@@ -135,8 +135,9 @@ Public Module Harness
     ''' <summary>Drops the file on the control as a file manager does.</summary>
     Public Sub Drop(control As Control, file As String)
         Dim data As New DataObject("FileNameW", New String() {file})
-        Raise(control, "OnDragOver", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None))
-        Raise(control, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+        Dim over As New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
+        Raise(control, "OnDragOver", over)
+        If over.Effect <> DragDropEffects.None Then Raise(control, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, over.Effect))
     End Sub
 
     ''' <summary>Raises one of the control's events through its protected On... method.</summary>
