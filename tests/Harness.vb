@@ -146,11 +146,6 @@ Public Module Harness
         Pump()
     End Sub
 
-    ''' <summary>A private field of the form.</summary>
-    Public Function Field(form As Form1, name As String) As Object
-        Return GetType(Form1).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
-    End Function
-
     Public Function Ini(name As String, section As String, key As String) As String
         Return New workIni.IniReader(Path.Combine(Folder, name)).ReadString(section, key, Nothing)
     End Function
