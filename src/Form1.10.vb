@@ -15,7 +15,7 @@ Partial Public Class Form1
 
     Private Sub tbObrázek1_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles tbObrázek1.DragDrop
         Dim aIPicture As Array
-        aIPicture = e.Data.GetData("FileNameW", False)
+        aIPicture = e.Data.GetData(DataFormats.FileDrop)
         tbObrázek1.Text = aIPicture.GetValue(0)
     End Sub
 
@@ -26,7 +26,7 @@ Partial Public Class Form1
 
     Private Sub tbObrázek2_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles tbObrázek2.DragDrop
         Dim aIPicture As Array
-        aIPicture = e.Data.GetData("FileNameW", False)
+        aIPicture = e.Data.GetData(DataFormats.FileDrop)
         tbObrázek2.Text = aIPicture.GetValue(0)
     End Sub
 
@@ -56,7 +56,7 @@ Partial Public Class Form1
 
     Private Sub tbCíl_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles tbCíl.DragDrop
         Dim aIPicture As Array
-        aIPicture = e.Data.GetData("FileNameW", False)
+        aIPicture = e.Data.GetData(DataFormats.FileDrop)
         tbCíl.Text = aIPicture.GetValue(0)
     End Sub
 
@@ -68,7 +68,7 @@ Partial Public Class Form1
         If aktivováno = 0 Then tbMyPicture.Text = "" : NeaktivovánoZobrazitStav() : Exit Sub
 
         Dim aIPicture As Array
-        aIPicture = e.Data.GetData("FileNameW", False)
+        aIPicture = e.Data.GetData(DataFormats.FileDrop)
         Try
             pbMyImage.Image = Image.FromFile(aIPicture.GetValue(0))
         Catch ex As Exception
@@ -426,7 +426,7 @@ Partial Public Class Form1
 
         tbwebtemp.Text = tbFinA1.Text & vbNewLine & TextBox3.Text & vbNewLine & tbFinA2.Text
         Me.Refresh()
-        tbwebtemp.SaveFile(My.Application.Info.DirectoryPath & "\WebStats.html", RichTextBoxStreamType.PlainText)
+        My.Computer.FileSystem.WriteAllText(My.Application.Info.DirectoryPath & "\WebStats.html", tbwebtemp.Text, False, System.Text.Encoding.UTF8)
         Me.Refresh()
 
         timStatistiky.Enabled = True

@@ -102,8 +102,8 @@ Partial Public Class Form1
         ' that order.
         tbwebtemp.Text = tbFinB1.Text & vbNewLine & TextBox3.Text & vbNewLine & tbFinB2.Text
         Me.Refresh()
-        ' Saved as plain text so the file holds the HTML itself and not RTF markup.
-        tbwebtemp.SaveFile(My.Application.Info.DirectoryPath & "\WebStats.html", RichTextBoxStreamType.PlainText)
+        ' Written as UTF-8 text, so the file holds the HTML itself with its accents.
+        My.Computer.FileSystem.WriteAllText(My.Application.Info.DirectoryPath & "\WebStats.html", tbwebtemp.Text, False, System.Text.Encoding.UTF8)
         Me.Refresh()
         timStatistiky.Enabled = True
         wbStats.Navigate(My.Application.Info.DirectoryPath & "\WebStats.html")

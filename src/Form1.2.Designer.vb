@@ -469,7 +469,6 @@ Partial Class Form1
         Me.tbwebtemp.Size = New System.Drawing.Size(31, 33)
         Me.tbwebtemp.TabIndex = 28
         Me.tbwebtemp.Text = ""
-        Me.tbwebtemp.WordWrap = False
         '
         'lbStat
         '

@@ -386,8 +386,10 @@ Partial Public Class Form1
                 pbTest2.Image = New Bitmap(bit, 442, CInt(442 / pomer))
                 Dim chyba As Boolean = False
 
-                ' Same three-name fallback as the first thumbnail, written into tbObrázek2.
+                ' Same three-name fallback as the first thumbnail, written into tbObrázek2. The
+                ' first name fails while it is the first thumbnail's file, as Windows keeps it locked.
                 Try 'uložení obrázku
+                    If tbObrázek1.Text = apppath & "thumbnails/" & tbNázev.Text & "1.jpg" Then Throw New IO.IOException()
                     pbTest2.Image.Save(apppath & "thumbnails/" & tbNázev.Text & "1.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
                     tbObrázek2.Text = apppath & "thumbnails/" & tbNázev.Text & "1.jpg"
                 Catch ex As Exception

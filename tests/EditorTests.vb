@@ -90,16 +90,35 @@ Public Class EditorTests
         form.Close()
     End Sub
 
+    ''' <summary>Puts the file on the X clipboard as another program does.</summary>
+    Private Sub ToClipboard(type As String, file As String)
+        Process.Start("xclip", "-selection clipboard -t " & type & " -i " & file).WaitForExit()
+    End Sub
+
     <Fact>
     Public Sub PicturesNeedANameAndAClipboardImageOrComeFromADroppedFile()
         FreshItems()
         Dim form As Form1 = Editor()
-        Clipboard.Clear()
+        ' Text copied in the program itself: the program holds the clipboard and answers xclip.
+        Clipboard.SetText("Gama")
         form.KryptonButton7.PerformClick()
         form.lbEditorÚprava.SelectedItem = "Gama"
         Pump()
         form.KryptonButton5.PerformClick()
         Assert.Equal({"Nejprve zadejte název položky nebo vyberze již vytvořenou položku ze seznamu", "Schránka neobsahuje obrázek"}, Messages)
+
+        ' Picture 2 keeps off picture 1's file, which Windows holds locked while it is shown.
+        Dim thumbnails As String = Path.Combine(Folder, "thumbnails")
+        Picture(Path.Combine(Folder, "pics", "wide.png"), 884, 500)
+        ToClipboard("image/png", Path.Combine(Folder, "pics", "wide.png"))
+        form.KryptonButton7.PerformClick()
+        Picture(Path.Combine(Folder, "pics", "tall.png"), 221, 300)
+        ToClipboard("image/png", Path.Combine(Folder, "pics", "tall.png"))
+        form.KryptonButton5.PerformClick()
+        Assert.Equal({Path.Combine(thumbnails, "Gama1.jpg"), Path.Combine(thumbnails, "Gama11.jpg")}, {form.tbObrázek1.Text, form.tbObrázek2.Text})
+        Assert.Equal({New Size(442, 250), New Size(442, 600)}, {form.pbTest1.Image.Size, form.pbTest2.Image.Size})
+        Assert.Equal({New Size(442, 250), New Size(442, 600)}, {Image.FromFile(form.tbObrázek1.Text).Size, Image.FromFile(form.tbObrázek2.Text).Size})
+        Assert.Equal(2, Messages.Count)
 
         Drop(form.tbObrázek1, Path.Combine(Folder, "pics", "a2.png"))
         Assert.Equal(Path.Combine(Folder, "pics", "a2.png"), form.tbObrázek1.Text)

@@ -132,9 +132,11 @@ Public Module Harness
         Raise(control, "OnClick", EventArgs.Empty)
     End Sub
 
-    ''' <summary>Drops the file on the control as a file manager does.</summary>
+    ''' <summary>Drops the file on the control as Mono's X11 drop hands it from a file manager.</summary>
     Public Sub Drop(control As Control, file As String)
-        Dim data As New DataObject("FileNameW", New String() {file})
+        Dim data As New DataObject(DataFormats.FileDrop, New String() {file})
+        data.SetData("FileName", file)
+        data.SetData("FileNameW", file)
         Dim over As New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
         Raise(control, "OnDragOver", over)
         If over.Effect <> DragDropEffects.None Then Raise(control, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, over.Effect))

@@ -7,7 +7,7 @@ Public Class StatsTests
 
     Private Function Stats(fromDay As Integer, toDay As Integer) As Form1
         Dim records As New List(Of String)
-        Dim plays = {Tuple.Create(day, "Alfa", 60), Tuple.Create(day, "Alfa", 30), Tuple.Create(day.AddDays(1), "Beta hra", 10), Tuple.Create(day.AddDays(9), "Alfa", 5)}
+        Dim plays = {Tuple.Create(day, "Pasiáns", 60), Tuple.Create(day, "Pasiáns", 30), Tuple.Create(day.AddDays(1), "Šachy", 10), Tuple.Create(day.AddDays(9), "Pasiáns", 5)}
         For i As Integer = 0 To plays.Length - 1
             records.AddRange({"[StatNo_" & (i + 1) & "]", "StartD=" & plays(i).Item1.ToShortDateString, "Name=" & plays(i).Item2, "GamePlay=" & plays(i).Item3})
         Next
@@ -51,7 +51,7 @@ Public Class StatsTests
     <Fact>
     Public Sub DetailedReportTotalsEachItemPerDayAfreshOnEachRun()
         Dim form As Form1 = Stats(-1, 1)
-        Dim rows As String = "['Den','Alfa','Beta hra']," & vbLf & "['10.6.',0,0]," & vbLf & "['11.6.',90,0]," & vbLf & "['12.6.',0,10]" & vbLf & form.tbFinB2.Text
+        Dim rows As String = "['Den','Pasiáns','Šachy']," & vbLf & "['10.6.',0,0]," & vbLf & "['11.6.',90,0]," & vbLf & "['12.6.',0,10]" & vbLf & form.tbFinB2.Text
         Click(form.KryptonButton26)
         Dim page As String = Report(form).Replace(vbCr, "")
         Assert.StartsWith(form.tbFinB1.Text, page)
