@@ -55,6 +55,33 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub TaskbarOptionSwitchesOnTheShownWindowAndHoldsAtTheNextStart()
+        FreshItems()
+        Dim form As Form1 = Start()
+        form.XtraTabControl1.SelectedTabPageIndex = 5
+        Pump()
+        Click(form.chbOnTask)
+        Pump()
+        Assert.False(form.ShowInTaskbar)
+        Assert.Equal("False", Ini("set.ini", "General", "OnTask"))
+        form.XtraTabControl1.SelectedTabPageIndex = 0
+        Click(form.btnS2)
+        Assert.Equal("Gama", form.btnP1.Text)
+        form.Location = New Point(40, 60)
+        form.Close()
+        Assert.Equal({"40", "60"}, {Ini("set.ini", "General", "LocX"), Ini("set.ini", "General", "LocY")})
+
+        form = Start()
+        Assert.True(form.Visible)
+        Assert.False(form.ShowInTaskbar)
+        Click(form.chbOnTask)
+        Pump()
+        Assert.True(form.ShowInTaskbar)
+        Assert.Equal("True", Ini("set.ini", "General", "OnTask"))
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub LayoutsAreListedPreviewedAndDownloaded()
         Fresh()
         Picture(Path.Combine(Folder, "Layout", "modra.png"), 900, 500)

@@ -7,6 +7,25 @@ Public Class KryptonForm
     Public Sub New()
         StateCommon = New PaletteForm(Sub() BackgroundImage = If(StateCommon.Back.Image, StateCommon.Header.Back.Image))
     End Sub
+
+    Private loaded, creating, loadDue As Boolean
+
+    ' Mono raises Load from inside the window's creation, and again each time the window is
+    ' recreated (ShowInTaskbar does that), so a window recreated from Load loses its handle.
+    ' Windows Forms raises Load once, after the window is made.
+    Protected Overrides Sub CreateHandle()
+        creating = True
+        MyBase.CreateHandle()
+        creating = False
+        If loadDue Then loadDue = False : OnLoad(EventArgs.Empty)
+    End Sub
+
+    Protected Overrides Sub OnLoad(e As EventArgs)
+        If loaded Then Return
+        If creating Then loadDue = True : Return
+        loaded = True
+        MyBase.OnLoad(e)
+    End Sub
 End Class
 
 Public Class KryptonButton
