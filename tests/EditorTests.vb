@@ -90,9 +90,9 @@ Public Class EditorTests
         form.Close()
     End Sub
 
-    ''' <summary>Puts the file on the X clipboard as another program does.</summary>
-    Private Sub ToClipboard(type As String, file As String)
-        Process.Start("xclip", "-selection clipboard -t " & type & " -i " & file).WaitForExit()
+    ''' <summary>Puts the PNG file on the X clipboard as another program does.</summary>
+    Private Sub ToClipboard(file As String)
+        Process.Start("xclip", "-selection clipboard -t image/png -i " & file).WaitForExit()
     End Sub
 
     <Fact>
@@ -110,10 +110,10 @@ Public Class EditorTests
         ' Picture 2 keeps off picture 1's file, which Windows holds locked while it is shown.
         Dim thumbnails As String = Path.Combine(Folder, "thumbnails")
         Picture(Path.Combine(Folder, "pics", "wide.png"), 884, 500)
-        ToClipboard("image/png", Path.Combine(Folder, "pics", "wide.png"))
+        ToClipboard(Path.Combine(Folder, "pics", "wide.png"))
         form.KryptonButton7.PerformClick()
         Picture(Path.Combine(Folder, "pics", "tall.png"), 221, 300)
-        ToClipboard("image/png", Path.Combine(Folder, "pics", "tall.png"))
+        ToClipboard(Path.Combine(Folder, "pics", "tall.png"))
         form.KryptonButton5.PerformClick()
         Assert.Equal({Path.Combine(thumbnails, "Gama1.jpg"), Path.Combine(thumbnails, "Gama11.jpg")}, {form.tbObrázek1.Text, form.tbObrázek2.Text})
         Assert.Equal({New Size(442, 250), New Size(442, 600)}, {form.pbTest1.Image.Size, form.pbTest2.Image.Size})
