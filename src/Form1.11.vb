@@ -28,7 +28,7 @@ Partial Public Class Form1
             ZobDenCelk = 1
         Else
             ' Both ends count as days, e.g. 1.3. to 7.3. gives 6 + 1 = 7 chart rows.
-            ZobDenCelk = (tbStatEnd.Value - tbStatStart.Value).Days + 1
+            ZobDenCelk = (tbStatEnd.Value.Date - tbStatStart.Value.Date).Days + 1
         End If
         lbStat.Items.Clear()
         TextBox3.Text = ""

@@ -115,6 +115,7 @@ Partial Public Class Form1
                 netverze = LineInput(1)
                 FileClose(1)
             Catch ex As Exception
+                FileClose(1)
                 netverze = "0.01" 'V případě chyby připojení k.internetu
             End Try
 
@@ -156,17 +157,20 @@ Partial Public Class Form1
     Private Sub bgwAktualizace_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwAktualizace.DoWork
         KontrolaAktivace()
         KontrolaAktualizace()
-        Try
-            MYjumplist = JumpList.CreateJumpList
-            MYjumplist.ClearAllUserTasks()
-            zápsiJumplistu()
-            lblJumpMess2.Visible = False
-            lblJumpMess.Visible = False
-        Catch ex As Exception
-            lblJumpMessEx.Text = ex.Message
-            lblJumpMess2.Visible = True
-            lblJumpMess.Visible = True
-        End Try
+        ' The jump list and its labels belong to the window's thread, so this part runs there.
+        Me.Invoke(Sub()
+            Try
+                MYjumplist = JumpList.CreateJumpList
+                MYjumplist.ClearAllUserTasks()
+                zápsiJumplistu()
+                lblJumpMess2.Visible = False
+                lblJumpMess.Visible = False
+            Catch ex As Exception
+                lblJumpMessEx.Text = ex.Message
+                lblJumpMess2.Visible = True
+                lblJumpMess.Visible = True
+            End Try
+        End Sub)
     End Sub
     'Další kroky po kontrole aktivace
     Sub FinKontrolaAktivace()

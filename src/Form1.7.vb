@@ -331,9 +331,8 @@ Partial Public Class Form1
                 ' Path is missing. A stored value shorter than four characters throws and gets the
                 ' placeholder.
                 localPath = ini7.ReadString(btnP1.Text, "Path", "****")
-                ' The test is case-sensitive: a path ending in ".LNK" takes the direct branch. A
-                ' path ending in ".lnk" is resolved through getShorcutPath first.
-                If localPath.Substring(localPath.Length - 4, 4) = ".lnk" Then
+                ' A path ending in ".lnk", in any case, is resolved through getShorcutPath first.
+                If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
                     ' 21 by 21 pixels is the icon size used on all ten item buttons.
                     btnP1.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP1.Text, "Path", "")), 21, 21)
                 Else
@@ -349,7 +348,7 @@ Partial Public Class Form1
                 btnP2.Values.Image = Nothing
             Else
                 localPath = ini7.ReadString(btnP2.Text, "Path", "****")
-                If localPath.Substring(localPath.Length - 4, 4) = ".lnk" Then
+                If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
                     btnP2.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP2.Text, "Path", "")), 21, 21)
                 Else
                     btnP2.Values.Image = iconimage(ini7.ReadString(btnP2.Text, "Path", ""), 21, 21)
@@ -364,7 +363,7 @@ Partial Public Class Form1
                 btnP3.Values.Image = Nothing
             Else
                 localPath = ini7.ReadString(btnP3.Text, "Path", "****")
-                If localPath.Substring(localPath.Length - 4, 4) = ".lnk" Then
+                If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
                     btnP3.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP3.Text, "Path", "")), 21, 21)
                 Else
                     btnP3.Values.Image = iconimage(ini7.ReadString(btnP3.Text, "Path", ""), 21, 21)
@@ -379,7 +378,7 @@ Partial Public Class Form1
                 btnP4.Values.Image = Nothing
             Else
                 localPath = ini7.ReadString(btnP4.Text, "Path", "****")
-                If localPath.Substring(localPath.Length - 4, 4) = ".lnk" Then
+                If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
                     btnP4.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP4.Text, "Path", "")), 21, 21)
                 Else
                     btnP4.Values.Image = iconimage(ini7.ReadString(btnP4.Text, "Path", ""), 21, 21)
@@ -394,7 +393,7 @@ Partial Public Class Form1
                 btnP5.Values.Image = Nothing
             Else
                 localPath = ini7.ReadString(btnP5.Text, "Path", "****")
-                If localPath.Substring(localPath.Length - 4, 4) = ".lnk" Then
+                If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
                     btnP5.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP5.Text, "Path", "")), 21, 21)
                 Else
                     btnP5.Values.Image = iconimage(ini7.ReadString(btnP5.Text, "Path", ""), 21, 21)
@@ -409,7 +408,7 @@ Partial Public Class Form1
                 btnP6.Values.Image = Nothing
             Else
                 localPath = ini7.ReadString(btnP6.Text, "Path", "****")
-                If localPath.Substring(localPath.Length - 4, 4) = ".lnk" Then
+                If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
                     btnP6.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP6.Text, "Path", "")), 21, 21)
                 Else
                     btnP6.Values.Image = iconimage(ini7.ReadString(btnP6.Text, "Path", ""), 21, 21)
@@ -424,7 +423,7 @@ Partial Public Class Form1
                 btnP7.Values.Image = Nothing
             Else
                 localPath = ini7.ReadString(btnP7.Text, "Path", "****")
-                If localPath.Substring(localPath.Length - 4, 4) = ".lnk" Then
+                If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
                     btnP7.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP7.Text, "Path", "")), 21, 21)
                 Else
                     btnP7.Values.Image = iconimage(ini7.ReadString(btnP7.Text, "Path", ""), 21, 21)
@@ -439,7 +438,7 @@ Partial Public Class Form1
                 btnP8.Values.Image = Nothing
             Else
                 localPath = ini7.ReadString(btnP8.Text, "Path", "****")
-                If localPath.Substring(localPath.Length - 4, 4) = ".lnk" Then
+                If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
                     btnP8.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP8.Text, "Path", "")), 21, 21)
                 Else
                     btnP8.Values.Image = iconimage(ini7.ReadString(btnP8.Text, "Path", ""), 21, 21)
@@ -454,7 +453,7 @@ Partial Public Class Form1
                 btnP9.Values.Image = Nothing
             Else
                 localPath = ini7.ReadString(btnP9.Text, "Path", "****")
-                If localPath.Substring(localPath.Length - 4, 4) = ".lnk" Then
+                If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
                     btnP9.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP9.Text, "Path", "")), 21, 21)
                 Else
                     btnP9.Values.Image = iconimage(ini7.ReadString(btnP9.Text, "Path", ""), 21, 21)
@@ -469,7 +468,7 @@ Partial Public Class Form1
                 btnP10.Values.Image = Nothing
             Else
                 localPath = ini7.ReadString(btnP10.Text, "Path", "****")
-                If localPath.Substring(localPath.Length - 4, 4) = ".lnk" Then
+                If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
                     btnP10.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP10.Text, "Path", "")), 21, 21)
                 Else
                     btnP10.Values.Image = iconimage(ini7.ReadString(btnP10.Text, "Path", ""), 21, 21)

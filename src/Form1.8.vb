@@ -128,11 +128,10 @@ Partial Public Class Form1
                     ' GesQRun.exe begins.
                     ini.Write("GesQRun", "msg", "ok")
                     ' Spaces become "+M" so the item name reaches GesQRun.exe as one argument: "My
-                    ' Game" becomes "My+MGame". The field itself keeps the encoded name after this
-                    ' line.
-                    zvolenápoložka = zvolenápoložka.Replace(" ", "+M")
+                    ' Game" becomes "My+MGame". The field itself keeps the plain name.
+                    Dim argument As String = zvolenápoložka.Replace(" ", "+M")
                     ' apppath is joined without a separator here, so it has to end with one.
-                    Process.Start((apppath & "GesQRun.exe"), zvolenápoložka) 'zvolená aplikace je spuštěna
+                    Process.Start((apppath & "GesQRun.exe"), argument) 'zvolená aplikace je spuštěna
                     If TypStartu = "Standard" Then
                         Me.Close()
                     End If
@@ -153,10 +152,10 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Builds the top-ten list from the click counts. Each of AllItems ai1 to ai1000 becomes its
-    ''' score padded to three digits followed by its name, so a plain string sort orders by score.
-    ''' For example, score 7 for "Doom" gives "007Doom" and score 42 gives "042Doom". After the sort
-    ''' and reverse the highest score comes first, and items with equal scores come out in
-    ''' descending name order.
+    ''' score padded to ten digits followed by its name, so a plain string sort orders by score.
+    ''' For example, score 7 for "Doom" gives "0000000007Doom" and score 1042 gives
+    ''' "0000001042Doom". After the sort and reverse the highest score comes first, and items with
+    ''' equal scores come out in descending name order.
     ''' </summary>
     Public Sub createTop10() 'plní INI údajem ve kterém je obsažena posložnost od nejvyse do nejnižší.
         Dim NewArray(999) As String
@@ -175,10 +174,10 @@ Partial Public Class Form1
                     vložit = "00"
                 Case 10 To 99
                     vložit = "0"
-                Case 100 To 999
+                Case Else
                     vložit = ""
             End Select
-            text = vložit & číslo & text
+            text = (vložit & číslo).PadLeft(10, "0"c) & text
             NewArray(i) = text 'naplnění druhého pole daným textem
             i = i + 1
         Loop Until i > 999 'open end cyklu
@@ -190,10 +189,10 @@ Partial Public Class Form1
         i = 0
         Do
             text = NewArray(i)
-            ' This strips the three-digit prefix, so "042Doom" is written back as "Doom". Empty
-            ' slots become "000" and sort to the end, so they only reach ts0 to ts9 when fewer
-            ' than ten items exist.
-            text = text.Remove(0, 3)
+            ' This strips the ten-digit prefix, so "0000000042Doom" is written back as "Doom".
+            ' Empty slots become "0000000000" and sort to the end, so they only reach ts0 to ts9
+            ' when fewer than ten items exist.
+            text = text.Remove(0, 10)
             ini7.Write("TopScore", "ts" & i, text)
             i = i + 1
         Loop Until i > 9

@@ -44,6 +44,8 @@ Partial Public Class Form1
         If tbNázev.Text = "" Then
             tf = False
             tbNázev.StateCommon.Back.Color1 = Color.LavenderBlush
+        Else
+            tbNázev.StateCommon.Back.Color1 = Color.White
         End If
         If tf = True Then
             Try
@@ -76,15 +78,15 @@ Partial Public Class Form1
             KryptonMessageBox.Show("Uloženo", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
             lbEditorÚprava.Enabled = True
 
-            ' Registers the name in AllItems unless it is already listed. The scan stops at the
-            ' first empty slot from ai1 to ai999, so a slot freed by a delete is reused. Setting v
-            ' to 999 makes Next end the loop.
+            ' Registers the name in AllItems unless it is already listed (the editor's list holds
+            ' AllItems). A new name goes into the first empty slot from ai1 to ai999, so a slot
+            ' freed by a delete is reused. Setting v to 999 makes Next end the loop.
             For v As Integer = 1 To 999
                 Try
                     If ini7.ReadString("AllItems", "ai" & v, "") = tbNázev.Text Then
                         Exit For
                     Else
-                        If ini7.ReadString("AllItems", "ai" & v, "") = "" Then
+                        If ini7.ReadString("AllItems", "ai" & v, "") = "" And Not lbEditorÚprava.Items.Contains(tbNázev.Text) Then
                             ini7.Write("AllItems", "ai" & v, tbNázev.Text)
                             v = 999
                         End If
@@ -337,7 +339,7 @@ Partial Public Class Form1
 #End Region
 
     Private Sub KryptonButton12_Click(sender As Object, e As EventArgs) Handles KryptonButton12.Click
-        If My.Computer.Info.OSVersion.Substring(0, 3) < "6.1" Then ' Windows 7
+        If New Version(My.Computer.Info.OSVersion) < New Version(6, 1) Then ' Windows 7
             KryptonMessageBox.Show("Tento systém nepodporuje vytváření jumplistů", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -408,9 +410,9 @@ Partial Public Class Form1
             Exit Sub
         End If
         Try
-            ' The saved address is a template. Every "*GES*" in it is replaced by the search text
-            ' exactly as typed.
-            WebBrowser1.Url = New Uri(webAdressa.Text.Replace("*GES*", tbSearchitem.Text))
+            ' The saved address is a template. Every "*GES*" in it is replaced by the search text,
+            ' URL-encoded.
+            WebBrowser1.Url = New Uri(webAdressa.Text.Replace("*GES*", Uri.EscapeDataString(tbSearchitem.Text)))
         Catch ex As Exception
             KryptonMessageBox.Show("Chybná adresa", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try

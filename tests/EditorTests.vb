@@ -61,6 +61,19 @@ Public Class EditorTests
         Pump()
         Assert.Equal("Nová", form.tbPopisek.Text)
         Assert.False(form.btnEditUlož.Enabled)
+
+        ' Saved again beside the gap that deleting Alfa leaves in ai1, Gama stays once, in ai3.
+        Call New workIni.IniReader(Path.Combine(Folder, "data7.ini")).DeleteKey("AllItems", "ai1")
+        form.XtraTabControl1.SelectedTabPageIndex = 0
+        form.XtraTabControl1.SelectedTabPageIndex = 1
+        Pump()
+        form.lbEditorÚprava.SelectedItem = "Gama"
+        form.tbCíl.Text = Script("gama.sh")
+        Pump()
+        form.btnEditUlož.PerformClick()
+        Pump()
+        Assert.Null(Ini("data7.ini", "AllItems", "ai1"))
+        Assert.Equal({"Beta hra", "Gama", "Delta", "Nová hra"}, form.lbEditorÚprava.Items.Cast(Of String))
         form.Close()
     End Sub
 

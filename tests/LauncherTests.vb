@@ -93,6 +93,24 @@ Public Class LauncherTests
         form.Close()
     End Sub
 
+    ''' <summary>The minimized start, past its activation gate, keeps the window and the chosen item.</summary>
+    <Fact>
+    Public Sub AMinimizedStartCanBeRepeated()
+        FreshItems()
+        Dim form As Form1 = Start()
+        Click(form.btnS1)
+        Click(form.btnP2)
+        GetType(Form1).GetField("TypStartu", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, "Minimalize")
+        form.StartPoložky()
+        Assert.True(WaitFor(Function() Ini("stat9.ini", "StatNo_1", "GamePlay") IsNot Nothing))
+        form.StartPoložky()
+        Assert.True(WaitFor(Function() Ini("stat9.ini", "StatNo_2", "GamePlay") IsNot Nothing))
+        Assert.Equal({"Beta hra", "Beta hra"}, {Ini("stat9.ini", "StatNo_1", "Name"), Ini("stat9.ini", "StatNo_2", "Name")})
+        Assert.Empty(Messages)
+        Assert.False(form.IsDisposed)
+        form.Close()
+    End Sub
+
     <Fact>
     Public Sub StartingAnItemWithoutItsTargetFails()
         FreshItems()
