@@ -206,12 +206,12 @@ Partial Public Class Form1
             btnAktualizovat.Text = "Kontrolu nelze dokončit"
         ElseIf netverze = "0.01" Then
             btnAktualizovat.Text = "Kontrolu nelze dokončit"
-        ElseIf netverze > pcverze Then
+        ElseIf Val(netverze) > Val(pcverze) Then
             Aktualizovat = 1
             SlideAktualizace.Images.Add(My.Resources.Gen_ko_2)
             SlideAktual_img.Images.Add(My.Resources.Gen_ko_2)
             btnAktualizovat.Text = "Novější verze uvolněna"
-        ElseIf netverze < pcverze Or netverze = pcverze Then
+        ElseIf Val(netverze) <= Val(pcverze) Then
             Aktualizovat = 0
             SlideAktualizace.Images.Add(My.Resources.Gen_ok_2)
             SlideAktual_img.Images.Add(My.Resources.Gen_ok_2)

@@ -53,6 +53,7 @@ Public Class StartTests
     <Theory>
     <InlineData("951", "Program je aktuální", False)>
     <InlineData("952", "Novější verze uvolněna", True)>
+    <InlineData("1000", "Novější verze uvolněna", True)>
     <InlineData(Nothing, "Kontrolu nelze dokončit", False)>
     Public Sub UpdateCheckComparesTheServersVersion(version As String, result As String, offered As Boolean)
         Fresh()
