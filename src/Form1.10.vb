@@ -38,7 +38,7 @@ Partial Public Class Form1
 
     Private Sub tbCíl_TextChanged(sender As Object, e As System.EventArgs) Handles tbCíl.TextChanged
         tbCíl.Text = tbCíl.Text.Replace(Chr(34), "")
-        If My.Computer.FileSystem.FileExists(getShorcutPath(tbCíl.Text)) = False Then
+        If My.Computer.FileSystem.FileExists(getShortcutPath(tbCíl.Text)) = False Then
             If gspExist = "nolnk" Then
                 lblCilNeexistuje.Visible = False
             Else
@@ -64,7 +64,7 @@ Partial Public Class Form1
         e.Effect = DragDropEffects.Copy
     End Sub
 
-    Private Sub KryptonTextBox1_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles tbMyPicture.DragDrop
+    Private Sub tbMyPicture_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles tbMyPicture.DragDrop
         If aktivováno = 0 Then tbMyPicture.Text = "" : NeaktivovánoZobrazitStav() : Exit Sub
 
         Dim aIPicture As Array
@@ -128,11 +128,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub KryptonTextBox1_DragOver(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles tbMyPicture.DragOver
+    Private Sub tbMyPicture_DragOver(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles tbMyPicture.DragOver
         e.Effect = DragDropEffects.Copy
     End Sub
 
-    Private Sub KryptonLinkLabel3_LinkClicked_2(sender As Object, e As System.EventArgs) Handles KryptonLinkLabel3.LinkClicked
+    Private Sub KryptonLinkLabel3_LinkClicked(sender As Object, e As System.EventArgs) Handles KryptonLinkLabel3.LinkClicked
         KryptonMessageBox.Show("Do tohoto pole přetáhněte požadovaný obrázek", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
@@ -438,7 +438,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Timer1_Tick_1(sender As Object, e As EventArgs) Handles timStatistiky.Tick
+    Private Sub timStatistiky_Tick(sender As Object, e As EventArgs) Handles timStatistiky.Tick
         pbGenerování.Text = "100"
         Me.Refresh()
         timStatistiky.Enabled = False

@@ -112,7 +112,7 @@ Partial Public Class Form1
         pbGenerování.Text = cPoc
         Me.Refresh()
     End Sub
-    Private Sub KryptonGroup22_Panel_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles panStat.Paint
+    Private Sub panStat_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles panStat.Paint
 
     End Sub
     ''' <summary>

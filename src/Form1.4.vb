@@ -27,7 +27,7 @@ Partial Public Class Form1
     ''' The target of a Windows shortcut (.lnk), with gspExist set to ""; any other path comes back
     ''' as it is, with gspExist set to "nolnk". An unreadable shortcut gives "".
     ''' </summary>
-    Function getShorcutPath(ByVal path As String) As String
+    Function getShortcutPath(ByVal path As String) As String
         If Not path.EndsWith(".lnk", StringComparison.OrdinalIgnoreCase) Then
             gspExist = "nolnk"
             Return path
@@ -51,52 +51,52 @@ Partial Public Class Form1
 
         Dim sr As String = ini.ReadString("JumpList", "Item1Name", "-")
         lblJump1.Text = sr
-        If Not My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(sr, "Path", ""))) Then
+        If Not My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(sr, "Path", ""))) Then
             If gspExist <> "nolnk" Then btnJump1.Visible = True
         End If
         sr = ini.ReadString("JumpList", "Item2Name", "-")
         lblJump2.Text = sr
-        If Not My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(sr, "Path", ""))) Then
+        If Not My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(sr, "Path", ""))) Then
             If gspExist <> "nolnk" Then btnJump2.Visible = True
         End If
         sr = ini.ReadString("JumpList", "Item3Name", "-")
         lblJump3.Text = sr
-        If Not My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(sr, "Path", ""))) Then
+        If Not My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(sr, "Path", ""))) Then
             If gspExist <> "nolnk" Then btnJump3.Visible = True
         End If
         sr = ini.ReadString("JumpList", "Item4Name", "-")
         lblJump4.Text = sr
-        If Not My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(sr, "Path", ""))) Then
+        If Not My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(sr, "Path", ""))) Then
             If gspExist <> "nolnk" Then btnJump4.Visible = True
         End If
         sr = ini.ReadString("JumpList", "Item5Name", "-")
         lblJump5.Text = sr
-        If Not My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(sr, "Path", ""))) Then
+        If Not My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(sr, "Path", ""))) Then
             If gspExist <> "nolnk" Then btnJump5.Visible = True
         End If
         sr = ini.ReadString("JumpList", "Item6Name", "-")
         lblJump6.Text = sr
-        If Not My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(sr, "Path", ""))) Then
+        If Not My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(sr, "Path", ""))) Then
             If gspExist <> "nolnk" Then btnJump6.Visible = True
         End If
         sr = ini.ReadString("JumpList", "Item7Name", "-")
         lblJump7.Text = sr
-        If Not My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(sr, "Path", ""))) Then
+        If Not My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(sr, "Path", ""))) Then
             If gspExist <> "nolnk" Then btnJump7.Visible = True
         End If
         sr = ini.ReadString("JumpList", "Item8Name", "-")
         lblJump8.Text = sr
-        If Not My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(sr, "Path", ""))) Then
+        If Not My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(sr, "Path", ""))) Then
             If gspExist <> "nolnk" Then btnJump8.Visible = True
         End If
         sr = ini.ReadString("JumpList", "Item9Name", "-")
         lblJump9.Text = sr
-        If Not My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(sr, "Path", ""))) Then
+        If Not My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(sr, "Path", ""))) Then
             If gspExist <> "nolnk" Then btnJump9.Visible = True
         End If
         sr = ini.ReadString("JumpList", "Item10Name", "-")
         lblJump10.Text = sr
-        If Not My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(sr, "Path", ""))) Then
+        If Not My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(sr, "Path", ""))) Then
             If gspExist <> "nolnk" Then btnJump10.Visible = True
         End If
     End Sub
@@ -162,7 +162,7 @@ Partial Public Class Form1
             Try
                 MYjumplist = JumpList.CreateJumpList
                 MYjumplist.ClearAllUserTasks()
-                zápsiJumplistu()
+                zápisJumplistu()
                 lblJumpMess2.Visible = False
                 lblJumpMess.Visible = False
             Catch ex As Exception
@@ -220,7 +220,7 @@ Partial Public Class Form1
         FinKontrolaAktivace()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timAktualizace.Tick
+    Private Sub timAktualizace_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timAktualizace.Tick
         Try
             timAktualizace.Enabled = False
             bgwAktualizace.RunWorkerAsync()
@@ -406,7 +406,7 @@ Partial Public Class Form1
         panStavProgramu.Visible = False
     End Sub
 
-    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVyřešit.Click
+    Private Sub btnVyřešit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVyřešit.Click
         panStavProgramu.Visible = False
         XtraTabControl1.SelectedTabPageIndex = 7 'Skok na stranu aktualizace a aktivace
     End Sub

@@ -104,7 +104,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub KryptonButton7_Click(sender As Object, e As EventArgs) Handles btnUložitKlíč.Click
+    Private Sub btnUložitKlíč_Click(sender As Object, e As EventArgs) Handles btnUložitKlíč.Click
         'Kontrola aktivace - klíč
 
         SlideAktiv_img.Images.Add(My.Resources.Gen_load_2)
@@ -227,7 +227,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub brnAktualizovat_Click(sender As Object, e As EventArgs) Handles btnAktualizovat.Click
+    Private Sub btnAktualizovat_Click(sender As Object, e As EventArgs) Handles btnAktualizovat.Click
         Try
             Dim browser As Windows.Forms.WebBrowser = New WebBrowser()
 
@@ -237,7 +237,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub KryptonButton1_Click_1(sender As Object, e As EventArgs) Handles KryptonButton1.Click
+    Private Sub KryptonButton1_Click(sender As Object, e As EventArgs) Handles KryptonButton1.Click
         Try
             Diagnostics.Process.Start("http://software.example/Kontakt.html")
         Catch ex As Exception

@@ -17,7 +17,7 @@ Partial Public Class Form1
   ''' the target. The ten blocks are identical apart from the slot number, so change them all
   ''' together.
   ''' </summary>
-  Public Sub zápsiJumplistu()
+  Public Sub zápisJumplistu()
     Dim MYCustomCategory As New JumpListCustomCategory("Připojené položky")
 
     Dim jlink1 As JumpListLink
@@ -31,9 +31,9 @@ Partial Public Class Form1
     Dim jlink9 As JumpListLink
     Dim jlink10 As JumpListLink
     Try
-    ' A slot is skipped unless the path from getShorcutPath exists and gspExist is not "nolnk".
-    ' VB's Or does not short-circuit, so getShorcutPath is still called when gspExist is "nolnk".
-    If My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item1Name", ""), "Path", ""))) = False _
+    ' A slot is skipped unless the path from getShortcutPath exists and gspExist is not "nolnk".
+    ' VB's Or does not short-circuit, so getShortcutPath is still called when gspExist is "nolnk".
+    If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item1Name", ""), "Path", ""))) = False _
 or gspExist = "nolnk" Then
     Else
     ' The raw Path from ini7 must also exist. An item therefore needs both files present.
@@ -48,7 +48,7 @@ or gspExist = "nolnk" Then
         ' If the icon cannot be set, the error is ignored and the item is still added, just
         ' without that icon.
         Try
-            jlink1.IconReference = New IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item1Name", ""), "Path", "")), 0)
+            jlink1.IconReference = New IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item1Name", ""), "Path", "")), 0)
         Catch ex As Exception
         End Try
     ' An exception anywhere in this slot skips only this slot. Later slots are still tried, and
@@ -60,7 +60,7 @@ or gspExist = "nolnk" Then
     End Try
 
     Try
-    If My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item2Name", ""), "Path", ""))) = False _
+    If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item2Name", ""), "Path", ""))) = False _
 or gspExist = "nolnk" Then
     Else
     If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item2Name", ""), "Path", "")) Then
@@ -68,7 +68,7 @@ or gspExist = "nolnk" Then
     jlink2.Title = ini.ReadString("JumpList", "Item2Name", "")
     jlink2.Arguments = """" & ini.ReadString("JumpList", "Item2Name", "") & """"
         Try
-            jlink2.IconReference = New IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item2Name", ""), "Path", "")), 0)
+            jlink2.IconReference = New IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item2Name", ""), "Path", "")), 0)
         Catch ex As Exception
         End Try
     MYCustomCategory.AddJumpListItems(jlink2)
@@ -78,7 +78,7 @@ or gspExist = "nolnk" Then
     End Try
 
  Try
-    If My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item3Name", ""), "Path", ""))) = False _
+    If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item3Name", ""), "Path", ""))) = False _
 or gspExist = "nolnk" Then
     Else
     If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item3Name", ""), "Path", "")) Then
@@ -86,7 +86,7 @@ or gspExist = "nolnk" Then
     jlink3.Title = ini.ReadString("JumpList", "Item3Name", "")
     jlink3.Arguments = """" & ini.ReadString("JumpList", "Item3Name", "") & """"
         Try
-            jlink3.IconReference = New IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item3Name", ""), "Path", "")), 0)
+            jlink3.IconReference = New IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item3Name", ""), "Path", "")), 0)
         Catch ex As Exception
         End Try
     MYCustomCategory.AddJumpListItems(jlink3)
@@ -96,7 +96,7 @@ or gspExist = "nolnk" Then
     End Try
 
      Try
-    If My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item4Name", ""), "Path", ""))) = False _
+    If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item4Name", ""), "Path", ""))) = False _
 or gspExist = "nolnk" Then
     Else
     If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item4Name", ""), "Path", "")) Then
@@ -104,7 +104,7 @@ or gspExist = "nolnk" Then
         jlink4.Title = ini.ReadString("JumpList", "Item4Name", "")
         jlink4.Arguments = """" & ini.ReadString("JumpList", "Item4Name", "") & """"
         Try
-            jlink4.IconReference = New IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item4Name", ""), "Path", "")), 0)
+            jlink4.IconReference = New IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item4Name", ""), "Path", "")), 0)
         Catch ex As Exception
         End Try
     MYCustomCategory.AddJumpListItems(jlink4)
@@ -114,7 +114,7 @@ or gspExist = "nolnk" Then
     End Try
 
  Try
-    If My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item5Name", ""), "Path", ""))) = False _
+    If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item5Name", ""), "Path", ""))) = False _
 or gspExist = "nolnk" Then
     Else
     If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item5Name", ""), "Path", "")) Then
@@ -122,7 +122,7 @@ or gspExist = "nolnk" Then
     jlink5.Title = ini.ReadString("JumpList", "Item5Name", "")
     jlink5.Arguments = """" & ini.ReadString("JumpList", "Item5Name", "") & """"
         Try
-            jlink5.IconReference = New IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item5Name", ""), "Path", "")), 0)
+            jlink5.IconReference = New IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item5Name", ""), "Path", "")), 0)
         Catch ex As Exception
         End Try
     MYCustomCategory.AddJumpListItems(jlink5)
@@ -132,7 +132,7 @@ or gspExist = "nolnk" Then
     End Try
 
      Try
-    If My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item6Name", ""), "Path", ""))) = False _
+    If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item6Name", ""), "Path", ""))) = False _
 or gspExist = "nolnk" Then
     Else
     If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item6Name", ""), "Path", "")) Then
@@ -140,7 +140,7 @@ or gspExist = "nolnk" Then
     jlink6.Title = ini.ReadString("JumpList", "Item6Name", "")
     jlink6.Arguments = """" & ini.ReadString("JumpList", "Item6Name", "") & """"
         Try
-            jlink6.IconReference = New IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item6Name", ""), "Path", "")), 0)
+            jlink6.IconReference = New IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item6Name", ""), "Path", "")), 0)
         Catch ex As Exception
         End Try
     MYCustomCategory.AddJumpListItems(jlink6)
@@ -151,7 +151,7 @@ or gspExist = "nolnk" Then
 
 
      Try
-    If My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item7Name", ""), "Path", ""))) = False _
+    If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item7Name", ""), "Path", ""))) = False _
 or gspExist = "nolnk" Then
     Else
     If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item7Name", ""), "Path", "")) Then
@@ -159,7 +159,7 @@ or gspExist = "nolnk" Then
     jlink7.Title = ini.ReadString("JumpList", "Item7Name", "")
     jlink7.Arguments = """" & ini.ReadString("JumpList", "Item7Name", "") & """"
         Try
-            jlink7.IconReference = New IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item7Name", ""), "Path", "")), 0)
+            jlink7.IconReference = New IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item7Name", ""), "Path", "")), 0)
         Catch ex As Exception
         End Try
     MYCustomCategory.AddJumpListItems(jlink7)
@@ -169,7 +169,7 @@ or gspExist = "nolnk" Then
     End Try
 
      Try
-    If My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item8Name", ""), "Path", ""))) = False _
+    If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item8Name", ""), "Path", ""))) = False _
 or gspExist = "nolnk" Then
     Else
     If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item8Name", ""), "Path", "")) Then
@@ -177,7 +177,7 @@ or gspExist = "nolnk" Then
     jlink8.Title = ini.ReadString("JumpList", "Item8Name", "")
     jlink8.Arguments = """" & ini.ReadString("JumpList", "Item8Name", "") & """"
         Try
-    jlink8.IconReference = New IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item8Name", ""), "Path", "")), 0)
+    jlink8.IconReference = New IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item8Name", ""), "Path", "")), 0)
         Catch ex As Exception
         End Try
     MYCustomCategory.AddJumpListItems(jlink8)
@@ -187,7 +187,7 @@ or gspExist = "nolnk" Then
     End Try
 
      Try
-    If My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item9Name", ""), "Path", ""))) = False _
+    If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item9Name", ""), "Path", ""))) = False _
 or gspExist = "nolnk" Then
     Else
     If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item9Name", ""), "Path", "")) Then
@@ -195,7 +195,7 @@ or gspExist = "nolnk" Then
     jlink9.Title = ini.ReadString("JumpList", "Item9Name", "")
     jlink9.Arguments = """" & ini.ReadString("JumpList", "Item9Name", "") & """"
         Try
-    jlink9.IconReference = New IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item9Name", ""), "Path", "")), 0)
+    jlink9.IconReference = New IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item9Name", ""), "Path", "")), 0)
         Catch ex As Exception
         End Try
     MYCustomCategory.AddJumpListItems(jlink9)
@@ -205,7 +205,7 @@ or gspExist = "nolnk" Then
     End Try
 
      Try
-    If My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item10Name", ""), "Path", ""))) = False _
+    If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item10Name", ""), "Path", ""))) = False _
 or gspExist = "nolnk" Then
     Else
     If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item10Name", ""), "Path", "")) Then
@@ -213,7 +213,7 @@ or gspExist = "nolnk" Then
     jlink10.Title = ini.ReadString("JumpList", "Item10Name", "")
     jlink10.Arguments = """" & ini.ReadString("JumpList", "Item10Name", "") & """"
         Try
-    jlink10.IconReference = New IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item10Name", ""), "Path", "")), 0)
+    jlink10.IconReference = New IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item10Name", ""), "Path", "")), 0)
         Catch ex As Exception
         End Try
     MYCustomCategory.AddJumpListItems(jlink10)

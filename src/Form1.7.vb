@@ -146,7 +146,7 @@ Partial Public Class Form1
     ''' </summary>
     Sub LoadDetails()
         If zvolenápoložka = "" Then Exit Sub
-        Dim cíl As String = getShorcutPath(ini7.ReadString(zvolenápoložka, "Path", ""))
+        Dim cíl As String = getShortcutPath(ini7.ReadString(zvolenápoložka, "Path", ""))
         Dim čas As Integer = ini7.ReadInteger(zvolenápoložka, "TimePlay", 0)
         lblNázev.Text = zvolenápoložka
         lblNázev.Values.Description = ini7.ReadString(zvolenápoložka, "Label", "")
@@ -295,7 +295,7 @@ Partial Public Class Form1
 
         Try
             ' lblNázev.Text is used as the settings section of the chosen item.
-            Dim sharedPathApp As String = getShorcutPath(ini7.ReadString(lblNázev.Text, "Path", ""))
+            Dim sharedPathApp As String = getShortcutPath(ini7.ReadString(lblNázev.Text, "Path", ""))
             ' The "-" default is not a loadable file, so a missing Image1 key throws, is caught,
             ' and adds nothing.
             imgSlide.Images.Add(Image.FromFile(ini7.ReadString(lblNázev.Text, "Image1", "-")))
@@ -304,7 +304,7 @@ Partial Public Class Form1
 
         ' Image2 has its own Try, so it still loads when Image1 fails.
         Try
-            Dim sharedPathApp As String = getShorcutPath(ini7.ReadString(lblNázev.Text, "Path", ""))
+            Dim sharedPathApp As String = getShortcutPath(ini7.ReadString(lblNázev.Text, "Path", ""))
             imgSlide.Images.Add(Image.FromFile(ini7.ReadString(lblNázev.Text, "Image2", "-")))
         Catch ex As Exception
         End Try
@@ -331,10 +331,10 @@ Partial Public Class Form1
                 ' Path is missing. A stored value shorter than four characters throws and gets the
                 ' placeholder.
                 localPath = ini7.ReadString(btnP1.Text, "Path", "****")
-                ' A path ending in ".lnk", in any case, is resolved through getShorcutPath first.
+                ' A path ending in ".lnk", in any case, is resolved through getShortcutPath first.
                 If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
                     ' 21 by 21 pixels is the icon size used on all ten item buttons.
-                    btnP1.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP1.Text, "Path", "")), 21, 21)
+                    btnP1.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP1.Text, "Path", "")), 21, 21)
                 Else
                     btnP1.Values.Image = iconimage(ini7.ReadString(btnP1.Text, "Path", ""), 21, 21)
                 End If
@@ -349,7 +349,7 @@ Partial Public Class Form1
             Else
                 localPath = ini7.ReadString(btnP2.Text, "Path", "****")
                 If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
-                    btnP2.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP2.Text, "Path", "")), 21, 21)
+                    btnP2.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP2.Text, "Path", "")), 21, 21)
                 Else
                     btnP2.Values.Image = iconimage(ini7.ReadString(btnP2.Text, "Path", ""), 21, 21)
                 End If
@@ -364,7 +364,7 @@ Partial Public Class Form1
             Else
                 localPath = ini7.ReadString(btnP3.Text, "Path", "****")
                 If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
-                    btnP3.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP3.Text, "Path", "")), 21, 21)
+                    btnP3.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP3.Text, "Path", "")), 21, 21)
                 Else
                     btnP3.Values.Image = iconimage(ini7.ReadString(btnP3.Text, "Path", ""), 21, 21)
                 End If
@@ -379,7 +379,7 @@ Partial Public Class Form1
             Else
                 localPath = ini7.ReadString(btnP4.Text, "Path", "****")
                 If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
-                    btnP4.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP4.Text, "Path", "")), 21, 21)
+                    btnP4.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP4.Text, "Path", "")), 21, 21)
                 Else
                     btnP4.Values.Image = iconimage(ini7.ReadString(btnP4.Text, "Path", ""), 21, 21)
                 End If
@@ -394,7 +394,7 @@ Partial Public Class Form1
             Else
                 localPath = ini7.ReadString(btnP5.Text, "Path", "****")
                 If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
-                    btnP5.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP5.Text, "Path", "")), 21, 21)
+                    btnP5.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP5.Text, "Path", "")), 21, 21)
                 Else
                     btnP5.Values.Image = iconimage(ini7.ReadString(btnP5.Text, "Path", ""), 21, 21)
                 End If
@@ -409,7 +409,7 @@ Partial Public Class Form1
             Else
                 localPath = ini7.ReadString(btnP6.Text, "Path", "****")
                 If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
-                    btnP6.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP6.Text, "Path", "")), 21, 21)
+                    btnP6.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP6.Text, "Path", "")), 21, 21)
                 Else
                     btnP6.Values.Image = iconimage(ini7.ReadString(btnP6.Text, "Path", ""), 21, 21)
                 End If
@@ -424,7 +424,7 @@ Partial Public Class Form1
             Else
                 localPath = ini7.ReadString(btnP7.Text, "Path", "****")
                 If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
-                    btnP7.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP7.Text, "Path", "")), 21, 21)
+                    btnP7.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP7.Text, "Path", "")), 21, 21)
                 Else
                     btnP7.Values.Image = iconimage(ini7.ReadString(btnP7.Text, "Path", ""), 21, 21)
                 End If
@@ -439,7 +439,7 @@ Partial Public Class Form1
             Else
                 localPath = ini7.ReadString(btnP8.Text, "Path", "****")
                 If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
-                    btnP8.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP8.Text, "Path", "")), 21, 21)
+                    btnP8.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP8.Text, "Path", "")), 21, 21)
                 Else
                     btnP8.Values.Image = iconimage(ini7.ReadString(btnP8.Text, "Path", ""), 21, 21)
                 End If
@@ -454,7 +454,7 @@ Partial Public Class Form1
             Else
                 localPath = ini7.ReadString(btnP9.Text, "Path", "****")
                 If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
-                    btnP9.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP9.Text, "Path", "")), 21, 21)
+                    btnP9.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP9.Text, "Path", "")), 21, 21)
                 Else
                     btnP9.Values.Image = iconimage(ini7.ReadString(btnP9.Text, "Path", ""), 21, 21)
                 End If
@@ -469,7 +469,7 @@ Partial Public Class Form1
             Else
                 localPath = ini7.ReadString(btnP10.Text, "Path", "****")
                 If localPath.Substring(localPath.Length - 4, 4).ToLower() = ".lnk" Then
-                    btnP10.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP10.Text, "Path", "")), 21, 21)
+                    btnP10.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP10.Text, "Path", "")), 21, 21)
                 Else
                     btnP10.Values.Image = iconimage(ini7.ReadString(btnP10.Text, "Path", ""), 21, 21)
                 End If

@@ -89,7 +89,7 @@ Partial Public Class Form1
             Exit Sub
         End Try
         If shortcut = ".lnk" Then 'vstup je v rámci spouštění zástupce
-            If My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(zvolenápoložka, "Path", ""))) = True Then
+            If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(zvolenápoložka, "Path", ""))) = True Then
                 exist = True
             Else
                 MsgBox("Položku nelze spustit: Cíl ze zástupce nenalezen", MsgBoxStyle.Critical)
@@ -252,7 +252,7 @@ Partial Public Class Form1
         ' leave the previous item's window name selected.
         cbNázevOkna.SelectedIndex = -1
         cbNázevOkna.SelectedItem = ini7.ReadString(tbNázev.Text, "TitleName", "")
-        If My.Computer.FileSystem.FileExists(getShorcutPath(tbCíl.Text)) = False Then
+        If My.Computer.FileSystem.FileExists(getShortcutPath(tbCíl.Text)) = False Then
             ' When gspExist is "nolnk", the missing-target label stays hidden even if no file is
             ' found.
             If gspExist = "nolnk" Then lblCilNeexistuje.Visible = False Else lblCilNeexistuje.Visible = True
@@ -305,7 +305,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub KryptonButton7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton7.Click
+    Private Sub KryptonButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton7.Click
         If tbNázev.Text = "" Then
             KryptonMessageBox.Show("Nejprve zadejte název položky nebo vyberze již vytvořenou položku ze seznamu", Me.Text,
                           MessageBoxButtons.OK, MessageBoxIcon.Information)

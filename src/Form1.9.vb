@@ -19,7 +19,7 @@ Partial Public Class Form1
     ''' target must exist, each image path must be empty or exist, and the name must be non-empty.
     ''' Each failing field turns LavenderBlush and nothing is saved.
     ''' </summary>
-    Private Sub KryptonButton8_Click(sender As Object, e As EventArgs) Handles btnEditUlož.Click
+    Private Sub btnEditUlož_Click(sender As Object, e As EventArgs) Handles btnEditUlož.Click
         Dim tf As Boolean = True
         Dim cesta As String
         If My.Computer.FileSystem.FileExists(tbCíl.Text) Then
@@ -126,7 +126,7 @@ Partial Public Class Form1
         KryptonMessageBox.Show("Popis nesmí být rozdělený klávesou ENTER na více řádků", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
-    Private Sub KryptonButton9_Click(sender As Object, e As EventArgs) Handles btnNovyZaznam.Click
+    Private Sub btnNovyZaznam_Click(sender As Object, e As EventArgs) Handles btnNovyZaznam.Click
         lbEditorÚprava.SelectedIndex = -1
         tbCíl.StateCommon.Back.Color1 = Nothing
         tbObrázek1.StateCommon.Back.Color1 = Nothing
@@ -200,7 +200,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub KryptonButton8_Click_1(sender As Object, e As EventArgs) Handles KryptonButton8.Click
+    Private Sub KryptonButton8_Click(sender As Object, e As EventArgs) Handles KryptonButton8.Click
         If lbEditorÚprava.SelectedItem = "" Then
             KryptonMessageBox.Show("Nevybrali jste žádnou položku na umístění", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -219,7 +219,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub KryptonButton9_Click_1(sender As Object, e As EventArgs) Handles KryptonButton9.Click
+    Private Sub KryptonButton9_Click(sender As Object, e As EventArgs) Handles KryptonButton9.Click
         If aktivováno = 0 Then
             NeaktivovánoZobrazitStav()
             Exit Sub
@@ -356,7 +356,7 @@ Partial Public Class Form1
             Try
                 MYjumplist = JumpList.CreateJumpList
                 MYjumplist.ClearAllUserTasks()
-                zápsiJumplistu()
+                zápisJumplistu()
             Catch ex As Exception
 
             End Try
@@ -374,7 +374,7 @@ Partial Public Class Form1
         Try
             MYjumplist = JumpList.CreateJumpList
             MYjumplist.ClearAllUserTasks()
-            zápsiJumplistu()
+            zápisJumplistu()
         Catch ex As Exception
 
         End Try
@@ -382,9 +382,9 @@ Partial Public Class Form1
 
 
     Private Sub lbJumplistItems_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lbJumplistItems.SelectedIndexChanged
-        ' gspExist is read after getShorcutPath runs. The value "nolnk" hides the missing-target
+        ' gspExist is read after getShortcutPath runs. The value "nolnk" hides the missing-target
         ' warning even when no file exists.
-        If My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString((lbJumplistItems.SelectedItem), "Path", ""))) = False Then
+        If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString((lbJumplistItems.SelectedItem), "Path", ""))) = False Then
             If gspExist = "nolnk" Then
                 lblNeexistuje2.Visible = False
             Else
@@ -397,7 +397,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub KryptonLinkLabel3_LinkClicked(sender As Object, e As EventArgs) Handles lblJumpMess2.LinkClicked
+    Private Sub lblJumpMess2_LinkClicked(sender As Object, e As EventArgs) Handles lblJumpMess2.LinkClicked
         KryptonMessageBox.Show(lblJumpMessEx.Text, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
