@@ -7,36 +7,6 @@ Imports Microsoft.WindowsAPICodePack.Taskbar
 Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Friend WithEvents KryptonHeader16 As ComponentFactory.Krypton.Toolkit.KryptonHeader
-    Friend WithEvents ButtonSpecAny5 As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
-    Friend WithEvents ButtonSpecAny6 As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
-    Friend WithEvents KryptonLabel22 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblStarts As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonButton29 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents KryptonButton28 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents KryptonLabel38 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonButton35 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents KryptonButton34 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents KryptonButton32 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents KryptonButton33 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents KryptonButton30 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents KryptonButton31 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents panVolbaPozadí As ComponentFactory.Krypton.Toolkit.KryptonGroup
-    Friend WithEvents btnVP01 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents LayoutCorY As ComponentFactory.Krypton.Toolkit.KryptonNumericUpDown
-    Friend WithEvents KryptonLabel39 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents PictureBox2 As ComponentFactory.Krypton.Toolkit.KryptonPanel
-    Friend WithEvents LayoutCorX As ComponentFactory.Krypton.Toolkit.KryptonNumericUpDown
-    Friend WithEvents btnVP00 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents btnVP02 As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents lblVP03 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents tbUrlLayout As ComponentFactory.Krypton.Toolkit.KryptonTextBox
-    Friend WithEvents cbLayouts As ComponentFactory.Krypton.Toolkit.KryptonComboBox
-    Friend WithEvents lblVP01 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonHeader20 As ComponentFactory.Krypton.Toolkit.KryptonHeader
-    Friend WithEvents KryptonLinkLabel9 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
-    Friend WithEvents KryptonLabel40 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-
     ''' <summary>
     ''' Each tab is recognised by its page index, so reordering pages in XtraTabControl1 changes
     ''' which refresh runs.
