@@ -384,7 +384,7 @@ Partial Public Class Form1
     Private Sub lbJumplistItems_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lbJumplistItems.SelectedIndexChanged
         ' gspExist is read after getShortcutPath runs. The value "nolnk" hides the missing-target
         ' warning even when no file exists.
-        If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString((lbJumplistItems.SelectedItem), "Path", ""))) = False Then
+        If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(lbJumplistItems.SelectedItem, "Path", ""))) = False Then
             If gspExist = "nolnk" Then
                 lblNeexistuje2.Visible = False
             Else

@@ -19,52 +19,52 @@ Partial Public Class Form1
     ''' </summary>
     Sub LoadImagesForSections()
         Try 'načítání obrázků logo
-            btnS1.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (CInt(zvolenáSekceOd) + 0), 0) & ".png")
+            btnS1.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (zvolenáSekceOd + 0), 0) & ".png")
         Catch ex As Exception
             btnS1.Values.Image = Nothing
         End Try
         Try
-            btnS2.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (CInt(zvolenáSekceOd) + 1), 0) & ".png")
+            btnS2.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (zvolenáSekceOd + 1), 0) & ".png")
         Catch ex As Exception
             btnS2.Values.Image = Nothing
         End Try
         Try
-            btnS3.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (CInt(zvolenáSekceOd) + 2), 0) & ".png")
+            btnS3.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (zvolenáSekceOd + 2), 0) & ".png")
         Catch ex As Exception
             btnS3.Values.Image = Nothing
         End Try
         Try
-            btnS4.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (CInt(zvolenáSekceOd) + 3), 0) & ".png")
+            btnS4.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (zvolenáSekceOd + 3), 0) & ".png")
         Catch ex As Exception
             btnS4.Values.Image = Nothing
         End Try
         Try
-            btnS5.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (CInt(zvolenáSekceOd) + 4), 0) & ".png")
+            btnS5.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (zvolenáSekceOd + 4), 0) & ".png")
         Catch ex As Exception
             btnS5.Values.Image = Nothing
         End Try
         Try
-            btnS6.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (CInt(zvolenáSekceOd) + 5), 0) & ".png")
+            btnS6.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (zvolenáSekceOd + 5), 0) & ".png")
         Catch ex As Exception
             btnS6.Values.Image = Nothing
         End Try
         Try
-            btnS7.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (CInt(zvolenáSekceOd) + 6), 0) & ".png")
+            btnS7.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (zvolenáSekceOd + 6), 0) & ".png")
         Catch ex As Exception
             btnS7.Values.Image = Nothing
         End Try
         Try
-            btnS8.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (CInt(zvolenáSekceOd) + 7), 0) & ".png")
+            btnS8.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (zvolenáSekceOd + 7), 0) & ".png")
         Catch ex As Exception
             btnS8.Values.Image = Nothing
         End Try
         Try
-            btnS9.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (CInt(zvolenáSekceOd) + 8), 0) & ".png")
+            btnS9.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (zvolenáSekceOd + 8), 0) & ".png")
         Catch ex As Exception
             btnS9.Values.Image = Nothing
         End Try
         Try
-            btnS10.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (CInt(zvolenáSekceOd) + 9), 0) & ".png")
+            btnS10.Values.Image = Image.FromFile((apppath + "/logoSec/gesLogo") & ini7.ReadInteger("SectionImages", "si" & (zvolenáSekceOd + 9), 0) & ".png")
         Catch ex As Exception
             btnS10.Values.Image = Nothing
         End Try

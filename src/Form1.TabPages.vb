@@ -37,7 +37,7 @@ Partial Public Class Form1
             End If
             LoadDetails()
         ElseIf XtraTabControl1.SelectedTabPageIndex = 6 Then
-            WebBrowser2.Url() = New Uri("http://help.example/onlinehelp/ges95.html")
+            WebBrowser2.Url = New Uri("http://help.example/onlinehelp/ges95.html")
         ElseIf XtraTabControl1.SelectedTabPageIndex = 1 Then
             lbEditorÚprava.Items.Clear()
             ' Keys ai1 to ai999 are read in order. Empty keys are skipped, so gaps are allowed,
