@@ -23,7 +23,6 @@ Partial Public Class Form1
         Dim StatText As String
         Dim StatText2 As String
         Dim StatPoc As Integer
-        ZobDenCelk = 0
         If tbStatEnd.Value.Date = tbStatStart.Value.Date Then
             ZobDenCelk = 1
         Else
@@ -35,7 +34,6 @@ Partial Public Class Form1
         tbwebtemp.Text = ""
         timStatistiky.Enabled = False
         wbStats.Visible = False
-        StatTemp = 0
         PocetXX = 1
         ' Scans the fixed record range StatNo_1 to StatNo_9999; an absent record reads as
         ' 1.1.1900, so it is skipped unless the period reaches back to that date.

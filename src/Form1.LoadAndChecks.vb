@@ -320,7 +320,7 @@ Partial Public Class Form1
         Dim Inum As String
 
         While Tmp_i < 1000
-            Inum = ini.ReadString("DelSectionIcons", "no" & CStr(Tmp_i), "exit99978")
+            Inum = ini.ReadString("DelSectionIcons", "no" & Tmp_i, "exit99978")
             If Inum = "exit99978" Then Exit While
 
             Try
@@ -383,12 +383,6 @@ Partial Public Class Form1
             StateCommon.Back.Image = bitmapOrigin
 
         End Using
-
-        vimageRect = New Rectangle(0, 0, 700, 350)
-
-        ' Assign the source image to the bitmap image, for building the chopped image..
-        hImage = StateCommon.Header.Back.Image
-
 
         ' Chop the right sized image from the original image.
         bitmapOrigin2 = New Bitmap(vimageRect.Width, vimageRect.Height)
