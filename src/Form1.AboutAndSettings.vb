@@ -268,9 +268,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing 'Uložení pozice a velikosti okna
-        If (
-            Me.Size.Width = My.Computer.Screen.WorkingArea.Width And Me.Size.Height = My.Computer.Screen.WorkingArea.Height _
-            ) Then
+        If Me.Size.Width = My.Computer.Screen.WorkingArea.Width And Me.Size.Height = My.Computer.Screen.WorkingArea.Height Then
             Exit Sub
         End If
         If (Me.WindowState = FormWindowState.Maximized) Then
@@ -285,7 +283,7 @@ Partial Public Class Form1
             ini.Write("General", "SizX", Me.Size.Width)
             ini.Write("General", "SizY", Me.Size.Height)
         End If
-        End Sub
+    End Sub
 
     Private Sub KryptonLinkLabel1_LinkClicked(sender As Object, e As EventArgs) Handles KryptonLinkLabel1.LinkClicked
         KryptonMessageBox.Show("V případě problémů s výkonem doporučeno vypnout." & vbNewLine & "Tato změna se projeví při příštím startu programu.", Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
